@@ -1,0 +1,73 @@
+' 代替（スタブ）: 入手できない外部コントロールライブラリ NnsTextBox の代わりです。
+' 画面のデザイナーが設定するプロパティと、その入力チェックだけを持ちます。
+Namespace NnsTextBox
+
+    ''' <summary>
+    ''' 入力チェック付きテキストボックス
+    ''' </summary>
+    Public Class NnsTextBox
+        Inherits TextBox
+
+        ''' <summary>文字モード（忽_全角 は FullHalf の別名）</summary>
+        Public Enum CHAR_MODE
+            FullHalf = 0
+            忽_全角 = FullHalf
+        End Enum
+
+        ''' <summary>入力モード（制限無 は All、数字OLY は Num の別名）</summary>
+        Public Enum USE_MODE
+            All = 0
+            Num = 1
+            制限無 = All
+            数字OLY = Num
+        End Enum
+
+        Public Property NnsCharMode As CHAR_MODE
+        Public Property NnsDecimal As Integer
+        Public Property NnsDefault As String = ""
+        Public Property NnsErrValue As Boolean
+        Public Property NnsExitCheck As Boolean
+        Public Property NnsFormat As String = ""
+        Public Property NnsMaxByte As Short
+        Public Property NnsMaxValue As Decimal
+        Public Property NnsMinValue As Decimal
+        Public Property NnsMode As USE_MODE
+        Public Property NnsMsg As String = ""
+        Public Property NnsNextFocus As Boolean
+        Public Property NnsOnlyChar As String = ""
+        Public Property NnsSelAll As Boolean
+        Public Property Nnsﾏｲﾅｽ As Boolean
+
+        Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+            MyBase.OnEnter(e)
+            If NnsSelAll Then Me.SelectAll()
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            'Enterで次のコントロールへ
+            If NnsNextFocus AndAlso e.KeyCode = Keys.Enter Then
+                e.SuppressKeyPress = True
+                Me.Parent.SelectNextControl(Me, True, True, True, True)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
+            MyBase.OnValidating(e)
+            If Not NnsExitCheck Then Return
+            If Me.Text = "" Then Me.Text = NnsDefault
+            If NnsMode <> USE_MODE.Num OrElse Me.Text = "" Then Return
+
+            Dim decValue As Decimal
+            If Not Decimal.TryParse(Me.Text, decValue) OrElse decValue < NnsMinValue OrElse decValue > NnsMaxValue _
+               OrElse (NnsOnlyChar <> "" AndAlso Me.Text.Any(Function(c) Not NnsOnlyChar.Contains(c))) Then
+                MessageBox.Show(NnsMsg, "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                e.Cancel = True
+            Else
+                Me.Text = decValue.ToString(NnsFormat)
+            End If
+        End Sub
+
+    End Class
+
+End Namespace
