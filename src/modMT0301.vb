@@ -43,17 +43,19 @@ Module modMT0301
         Call subIni読込(strIniPath)
 
         Dim frm As Form
-        If str画面 = "0302" Then frm = New frmMT0302_設定 Else frm = New frmMT0301_設定
+        Dim udt() As 項目Data
+        If str画面 = "0302" Then
+            frm = New frmMT0302_設定
+            udt = gudt項目Data0302
+        Else
+            str画面 = "0301"
+            frm = New frmMT0301_設定
+            udt = gudt項目Data0301
+        End If
         Dim wk_Result As DialogResult = frm.ShowDialog()
         frm.Dispose()
 
-        If wk_Result = DialogResult.Yes Then
-            If str画面 = "0302" Then
-                Call subIni書込(strIniPath, "0302", gudt項目Data0302)
-            Else
-                Call subIni書込(strIniPath, "0301", gudt項目Data0301)
-            End If
-        End If
+        If wk_Result = DialogResult.Yes Then Call subIni書込(strIniPath, str画面, udt)
         Return wk_Result
     End Function
 #End Region
