@@ -55,7 +55,6 @@ Partial Class frmPassWord
         '
         Me.AcceptButton = Me.btnOK
         Me.ClientSize = New System.Drawing.Size(306, 52)
-        Me.ControlBox = False
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.txtPassWord)
         Me.Controls.Add(Me.lblPassWord)

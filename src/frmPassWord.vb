@@ -5,6 +5,11 @@ Public Class frmPassWord
 #End Region
 
 #Region "//メインＣＯＤＥ"
+    Private Sub frmPassWord_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ''''''''コントロールボックス使用不可（デザイナで外すと Mono ではクライアント領域が削られます）
+        Me.ControlBox = False
+    End Sub
+
     Private Sub frmPassWord_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         '表示のたびに空の入力から始めます
         If Me.Visible Then
