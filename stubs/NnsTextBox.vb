@@ -52,6 +52,15 @@ Namespace NnsTextBox
             End If
         End Sub
 
+        Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            If NnsMode <> USE_MODE.Num OrElse Char.IsControl(e.KeyChar) Then Return
+            '数字OLY: NnsOnlyChar（空なら数字）にない文字と、NnsMaxValue を超える値になる文字は入力させません
+            '（画面のＦキーはフォーカスを移さず OnValidating を通らないため、打った時点で止めます）
+            Dim strText As String = Me.Text.Remove(Me.SelectionStart, Me.SelectionLength).Insert(Me.SelectionStart, e.KeyChar)
+            If Not If(NnsOnlyChar = "", "0123456789", NnsOnlyChar).Contains(e.KeyChar) OrElse Val(strText) > NnsMaxValue Then e.Handled = True
+        End Sub
+
         Protected Overrides Sub OnValidating(ByVal e As System.ComponentModel.CancelEventArgs)
             MyBase.OnValidating(e)
             If Not NnsExitCheck Then Return

@@ -56,6 +56,15 @@ Friend Class cls画面操作
         Return 手順(str画面, Sub(f) DirectCast(f.Controls("CntFP"), cntFkeyPanel86.cntFkeyPanel86).cntFkey_Down_Chk(intNo))
     End Function
 
+    ''' <summary>キーで打つのと同じく、文字を１つずつ WM_CHAR でテキストボックスに送ります。</summary>
+    Public Shared Sub 文字入力(ByVal txt As TextBox, ByVal strKeys As String)
+        txt.Focus()
+        Dim mi As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each c As Char In strKeys
+            mi.Invoke(txt, {Message.Create(txt.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+        Next
+    End Sub
+
     Public Shared Function 手順(ByVal str画面 As String, ByVal act As Action(Of Form)) As KeyValuePair(Of String, Action(Of Form))
         Return New KeyValuePair(Of String, Action(Of Form))(str画面, act)
     End Function
