@@ -142,7 +142,7 @@ Public Class frmMT0301_設定
 
     End Sub
 
-    Private Sub FrmMT1205_設定_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmMT0301_設定_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         'キーダウン指定
         If (e.KeyCode >= System.Windows.Forms.Keys.F1) And (e.KeyCode <= System.Windows.Forms.Keys.F12) Then
             ' Keys.F1 to Keys.F12 are consecutive, so F1 gives 1 and F12 gives 12.

@@ -129,7 +129,7 @@ Public Class frmMT0302_設定
 
     End Sub
 
-    Private Sub FrmMT1205_設定_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmMT0302_設定_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
 
         If ((Keys.F1 <= e.KeyCode) And (e.KeyCode <= Keys.F12)) Then
             ' Keys.F1 is &H70, so F1 to F12 become 1 to 12, which match F終了, F中止 and F実行.
