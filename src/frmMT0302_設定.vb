@@ -24,60 +24,59 @@ Public Class frmMT0302_設定
 
     Private Sub frmMT0302_設定_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Me.mrbn(1 + 1) = rbn1
-        Me.mrbn(1 + 2) = rbn2
-        Me.mrbn(1 + 3) = rbn3
-        Me.mrbn(1 + 4) = rbn4
-        Me.mrbn(1 + 5) = rbn5
-        Me.mrbn(1 + 6) = rbn6
-        Me.mrbn(1 + 7) = rbn7
-        Me.mrbn(1 + 8) = rbn8
+        Me.mrbn(2) = rbn1
+        Me.mrbn(3) = rbn2
+        Me.mrbn(4) = rbn3
+        Me.mrbn(5) = rbn4
+        Me.mrbn(6) = rbn5
+        Me.mrbn(7) = rbn6
+        Me.mrbn(8) = rbn7
+        Me.mrbn(9) = rbn8
         ' Rows follow screen order, not control numbers. The 帳合先 row (rbn12, cmbUse12, txtValue12)
         ' sits between 備考 and 処理日付, so it fills slot 10.
-        Me.mrbn(1 + 9) = rbn12
-        Me.mrbn(1 + 10) = rbn9
-        ' F実行 is 12, so this is slot 12. Changing that constant would move the row.
-        Me.mrbn(F実行) = rbn10
-        Me.mrbn(1 + 12) = rbn11
+        Me.mrbn(10) = rbn12
+        Me.mrbn(11) = rbn9
+        Me.mrbn(12) = rbn10
+        Me.mrbn(13) = rbn11
 
-        mcboUse(1 + 1) = cmbUse1
-        mcboUse(1 + 2) = cmbUse2
-        mcboUse(1 + 3) = cmbUse3
-        mcboUse(1 + 4) = cmbUse4
-        mcboUse(1 + 5) = cmbUse5
-        mcboUse(1 + 6) = cmbUse6
-        mcboUse(1 + 7) = cmbUse7
-        mcboUse(1 + 8) = cmbUse8
-        mcboUse(1 + 9) = cmbUse12
-        mcboUse(1 + 10) = cmbUse9
-        mcboUse(F実行) = cmbUse10
-        mcboUse(1 + 12) = cmbUse11
+        mcboUse(2) = cmbUse1
+        mcboUse(3) = cmbUse2
+        mcboUse(4) = cmbUse3
+        mcboUse(5) = cmbUse4
+        mcboUse(6) = cmbUse5
+        mcboUse(7) = cmbUse6
+        mcboUse(8) = cmbUse7
+        mcboUse(9) = cmbUse8
+        mcboUse(10) = cmbUse12
+        mcboUse(11) = cmbUse9
+        mcboUse(12) = cmbUse10
+        mcboUse(13) = cmbUse11
 
-        mcboInit(1 + 1) = cmbInit1
-        mcboInit(1 + 2) = cmbInit2
-        mcboInit(1 + 3) = cmbInit3
-        mcboInit(1 + 4) = cmbInit4
-        mcboInit(1 + 5) = cmbInit5
-        mcboInit(1 + 6) = cmbInit6
-        mcboInit(1 + 7) = cmbInit7
-        mcboInit(1 + 8) = cmbInit8
-        mcboInit(1 + 9) = cmbInit12
-        mcboInit(1 + 10) = cmbInit9
-        mcboInit(F実行) = cmbInit10
-        mcboInit(1 + 12) = cmbInit11
+        mcboInit(2) = cmbInit1
+        mcboInit(3) = cmbInit2
+        mcboInit(4) = cmbInit3
+        mcboInit(5) = cmbInit4
+        mcboInit(6) = cmbInit5
+        mcboInit(7) = cmbInit6
+        mcboInit(8) = cmbInit7
+        mcboInit(9) = cmbInit8
+        mcboInit(10) = cmbInit12
+        mcboInit(11) = cmbInit9
+        mcboInit(12) = cmbInit10
+        mcboInit(13) = cmbInit11
 
-        mtxtValue(1 + 1) = txtValue1
-        mtxtValue(1 + 2) = txtValue2
-        mtxtValue(1 + 3) = txtValue3
-        mtxtValue(1 + 4) = txtValue4
-        mtxtValue(1 + 5) = txtValue5
-        mtxtValue(1 + 6) = txtValue6
-        mtxtValue(1 + 7) = txtValue7
-        mtxtValue(1 + 8) = txtValue8
-        mtxtValue(1 + 9) = txtValue12
-        mtxtValue(1 + 10) = txtValue9
-        mtxtValue(F実行) = txtValue10
-        mtxtValue(1 + 12) = txtValue11
+        mtxtValue(2) = txtValue1
+        mtxtValue(3) = txtValue2
+        mtxtValue(4) = txtValue3
+        mtxtValue(5) = txtValue4
+        mtxtValue(6) = txtValue5
+        mtxtValue(7) = txtValue6
+        mtxtValue(8) = txtValue7
+        mtxtValue(9) = txtValue8
+        mtxtValue(10) = txtValue12
+        mtxtValue(11) = txtValue9
+        mtxtValue(12) = txtValue10
+        mtxtValue(13) = txtValue11
 
         With Me
             .MaximizeBox = False
