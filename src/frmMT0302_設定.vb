@@ -123,7 +123,7 @@ Public Class frmMT0302_設定
             Fkey(i) = CntFP.mcntFPintF_FUNC(i)
         Next
 
-        CntFP.cntsubFP_Disp(F終了)
+        CntFP.cntsubFP_Disp(1)
         sub処理開始()
 
     End Sub
@@ -131,8 +131,8 @@ Public Class frmMT0302_設定
     Private Sub frmMT0302_設定_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
 
         If ((Keys.F1 <= e.KeyCode) And (e.KeyCode <= Keys.F12)) Then
-            ' Keys.F1 is &H70, so F1 to F12 become 1 to 12, which match F終了, F中止 and F実行.
-            Call CntFP.cntFkey_Down_Chk(e.KeyCode - &H6F)
+            ' F1 to F12 become 1 to 12, which match F終了, F中止 and F実行.
+            Call CntFP.cntFkey_Down_Chk(e.KeyCode - Keys.F1 + 1)
         End If
 
     End Sub
@@ -252,8 +252,8 @@ Public Class frmMT0302_設定
         For i = 2 To 13
             With gudt項目Data0302(i)
                 ' Xor 1 undoes subSetComboBox: index 0 saves 1 and index 1 saves 0.
-                .intLevel = mcboUse(i).SelectedIndex Xor &H1
-                .intInit = mcboInit(i).SelectedIndex Xor &H1
+                .intLevel = mcboUse(i).SelectedIndex Xor 1
+                .intInit = mcboInit(i).SelectedIndex Xor 1
                 .intFocus = CInt(IIf(mrbn(i).Checked, 1, 0))
                 .strNewSet = mtxtValue(i).Text
             End With
