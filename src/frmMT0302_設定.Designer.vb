@@ -117,7 +117,7 @@ Partial Class frmMT0302_設定
         Me.txtValue12.Location = New System.Drawing.Point(480, 400)
         Me.txtValue12.MaxLength = 6
         Me.txtValue12.Name = "txtValue12"
-        Me.txtValue12.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue12.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue12.NnsDecimal = 0
         Me.txtValue12.NnsDefault = ""
         Me.txtValue12.NnsErrValue = False
@@ -126,7 +126,7 @@ Partial Class frmMT0302_設定
         Me.txtValue12.NnsMaxByte = 32767
         Me.txtValue12.NnsMaxValue = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.txtValue12.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue12.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue12.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue12.NnsMsg = "入力の値が正しくありません"
         Me.txtValue12.NnsNextFocus = True
         Me.txtValue12.NnsOnlyChar = ""
@@ -194,7 +194,7 @@ Partial Class frmMT0302_設定
         Me.txtValue4.Location = New System.Drawing.Point(480, 241)
         Me.txtValue4.MaxLength = 1
         Me.txtValue4.Name = "txtValue4"
-        Me.txtValue4.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue4.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue4.NnsDecimal = 0
         Me.txtValue4.NnsDefault = "0"
         Me.txtValue4.NnsErrValue = False
@@ -203,7 +203,7 @@ Partial Class frmMT0302_設定
         Me.txtValue4.NnsMaxByte = 32767
         Me.txtValue4.NnsMaxValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.txtValue4.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue4.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue4.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue4.NnsMsg = "入力の値が正しくありません"
         Me.txtValue4.NnsNextFocus = True
         Me.txtValue4.NnsOnlyChar = "01"
@@ -330,7 +330,7 @@ Partial Class frmMT0302_設定
         Me.txtValue11.Location = New System.Drawing.Point(481, 496)
         Me.txtValue11.MaxLength = 5
         Me.txtValue11.Name = "txtValue11"
-        Me.txtValue11.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue11.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue11.NnsDecimal = 0
         Me.txtValue11.NnsDefault = ""
         Me.txtValue11.NnsErrValue = False
@@ -339,7 +339,7 @@ Partial Class frmMT0302_設定
         Me.txtValue11.NnsMaxByte = 32767
         Me.txtValue11.NnsMaxValue = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.txtValue11.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue11.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue11.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue11.NnsMsg = "入力の値が正しくありません"
         Me.txtValue11.NnsNextFocus = True
         Me.txtValue11.NnsOnlyChar = ""
@@ -385,7 +385,7 @@ Partial Class frmMT0302_設定
         Me.txtValue10.Location = New System.Drawing.Point(481, 464)
         Me.txtValue10.MaxLength = 1
         Me.txtValue10.Name = "txtValue10"
-        Me.txtValue10.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue10.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue10.NnsDecimal = 0
         Me.txtValue10.NnsDefault = ""
         Me.txtValue10.NnsErrValue = False
@@ -394,7 +394,7 @@ Partial Class frmMT0302_設定
         Me.txtValue10.NnsMaxByte = 32767
         Me.txtValue10.NnsMaxValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.txtValue10.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue10.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue10.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue10.NnsMsg = "入力の値が正しくありません"
         Me.txtValue10.NnsNextFocus = True
         Me.txtValue10.NnsOnlyChar = "01"
@@ -413,7 +413,7 @@ Partial Class frmMT0302_設定
         Me.txtValue9.Location = New System.Drawing.Point(481, 432)
         Me.txtValue9.MaxLength = 1
         Me.txtValue9.Name = "txtValue9"
-        Me.txtValue9.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue9.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue9.NnsDecimal = 0
         Me.txtValue9.NnsDefault = ""
         Me.txtValue9.NnsErrValue = False
@@ -422,7 +422,7 @@ Partial Class frmMT0302_設定
         Me.txtValue9.NnsMaxByte = 32767
         Me.txtValue9.NnsMaxValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.txtValue9.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue9.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue9.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue9.NnsMsg = "入力の値が正しくありません"
         Me.txtValue9.NnsNextFocus = True
         Me.txtValue9.NnsOnlyChar = "01"
@@ -441,7 +441,7 @@ Partial Class frmMT0302_設定
         Me.txtValue8.Location = New System.Drawing.Point(481, 368)
         Me.txtValue8.MaxLength = 0
         Me.txtValue8.Name = "txtValue8"
-        Me.txtValue8.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue8.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue8.NnsDecimal = 0
         Me.txtValue8.NnsDefault = "0"
         Me.txtValue8.NnsErrValue = False
@@ -450,7 +450,7 @@ Partial Class frmMT0302_設定
         Me.txtValue8.NnsMaxByte = 32767
         Me.txtValue8.NnsMaxValue = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.txtValue8.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue8.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.制限無
+        Me.txtValue8.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.All
         Me.txtValue8.NnsMsg = ""
         Me.txtValue8.NnsNextFocus = True
         Me.txtValue8.NnsOnlyChar = ""
@@ -469,7 +469,7 @@ Partial Class frmMT0302_設定
         Me.txtValue7.Location = New System.Drawing.Point(481, 333)
         Me.txtValue7.MaxLength = 5
         Me.txtValue7.Name = "txtValue7"
-        Me.txtValue7.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue7.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue7.NnsDecimal = 0
         Me.txtValue7.NnsDefault = ""
         Me.txtValue7.NnsErrValue = False
@@ -478,7 +478,7 @@ Partial Class frmMT0302_設定
         Me.txtValue7.NnsMaxByte = 32767
         Me.txtValue7.NnsMaxValue = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.txtValue7.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue7.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue7.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue7.NnsMsg = "入力の値が正しくありません"
         Me.txtValue7.NnsNextFocus = True
         Me.txtValue7.NnsOnlyChar = ""
@@ -497,7 +497,7 @@ Partial Class frmMT0302_設定
         Me.txtValue6.Location = New System.Drawing.Point(481, 302)
         Me.txtValue6.MaxLength = 6
         Me.txtValue6.Name = "txtValue6"
-        Me.txtValue6.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue6.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue6.NnsDecimal = 0
         Me.txtValue6.NnsDefault = ""
         Me.txtValue6.NnsErrValue = False
@@ -506,7 +506,7 @@ Partial Class frmMT0302_設定
         Me.txtValue6.NnsMaxByte = 32767
         Me.txtValue6.NnsMaxValue = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.txtValue6.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue6.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue6.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue6.NnsMsg = "入力の値が正しくありません"
         Me.txtValue6.NnsNextFocus = True
         Me.txtValue6.NnsOnlyChar = ""
@@ -526,7 +526,7 @@ Partial Class frmMT0302_設定
         Me.txtValue5.Location = New System.Drawing.Point(481, 270)
         Me.txtValue5.MaxLength = 5
         Me.txtValue5.Name = "txtValue5"
-        Me.txtValue5.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue5.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue5.NnsDecimal = 0
         Me.txtValue5.NnsDefault = ""
         Me.txtValue5.NnsErrValue = False
@@ -535,7 +535,7 @@ Partial Class frmMT0302_設定
         Me.txtValue5.NnsMaxByte = 32767
         Me.txtValue5.NnsMaxValue = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.txtValue5.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue5.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue5.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue5.NnsMsg = "入力の値が正しくありません"
         Me.txtValue5.NnsNextFocus = True
         Me.txtValue5.NnsOnlyChar = ""
@@ -554,7 +554,7 @@ Partial Class frmMT0302_設定
         Me.txtValue3.Location = New System.Drawing.Point(481, 208)
         Me.txtValue3.MaxLength = 1
         Me.txtValue3.Name = "txtValue3"
-        Me.txtValue3.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue3.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue3.NnsDecimal = 0
         Me.txtValue3.NnsDefault = "0"
         Me.txtValue3.NnsErrValue = False
@@ -563,7 +563,7 @@ Partial Class frmMT0302_設定
         Me.txtValue3.NnsMaxByte = 32767
         Me.txtValue3.NnsMaxValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.txtValue3.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue3.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue3.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue3.NnsMsg = "入力の値が正しくありません"
         Me.txtValue3.NnsNextFocus = True
         Me.txtValue3.NnsOnlyChar = "01"
@@ -582,7 +582,7 @@ Partial Class frmMT0302_設定
         Me.txtValue2.Location = New System.Drawing.Point(481, 176)
         Me.txtValue2.MaxLength = 1
         Me.txtValue2.Name = "txtValue2"
-        Me.txtValue2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue2.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue2.NnsDecimal = 0
         Me.txtValue2.NnsDefault = "0"
         Me.txtValue2.NnsErrValue = False
@@ -591,7 +591,7 @@ Partial Class frmMT0302_設定
         Me.txtValue2.NnsMaxByte = 32767
         Me.txtValue2.NnsMaxValue = New Decimal(New Integer() {1, 0, 0, 0})
         Me.txtValue2.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue2.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue2.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue2.NnsMsg = "入力の値が正しくありません"
         Me.txtValue2.NnsNextFocus = True
         Me.txtValue2.NnsOnlyChar = "01"
@@ -610,7 +610,7 @@ Partial Class frmMT0302_設定
         Me.txtValue1.Location = New System.Drawing.Point(481, 143)
         Me.txtValue1.MaxLength = 1
         Me.txtValue1.Name = "txtValue1"
-        Me.txtValue1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.忽_全角
+        Me.txtValue1.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.FullHalf
         Me.txtValue1.NnsDecimal = 0
         Me.txtValue1.NnsDefault = "0"
         Me.txtValue1.NnsErrValue = False
@@ -619,7 +619,7 @@ Partial Class frmMT0302_設定
         Me.txtValue1.NnsMaxByte = 32767
         Me.txtValue1.NnsMaxValue = New Decimal(New Integer() {4, 0, 0, 0})
         Me.txtValue1.NnsMinValue = New Decimal(New Integer() {0, 0, 0, 0})
-        Me.txtValue1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.数字OLY
+        Me.txtValue1.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.Num
         Me.txtValue1.NnsMsg = "入力の値が正しくありません"
         Me.txtValue1.NnsNextFocus = True
         Me.txtValue1.NnsOnlyChar = "01234"

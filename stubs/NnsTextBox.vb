@@ -8,18 +8,15 @@ Namespace NnsTextBox
     Public Class NnsTextBox
         Inherits TextBox
 
-        ''' <summary>文字モード（忽_全角 は FullHalf の別名）</summary>
+        ''' <summary>文字モード</summary>
         Public Enum CHAR_MODE
             FullHalf = 0
-            忽_全角 = FullHalf
         End Enum
 
-        ''' <summary>入力モード（制限無 は All、数字OLY は Num の別名）</summary>
+        ''' <summary>入力モード（All:制限なし  Num:数字のみ）</summary>
         Public Enum USE_MODE
             All = 0
             Num = 1
-            制限無 = All
-            数字OLY = Num
         End Enum
 
         Public Property NnsCharMode As CHAR_MODE
@@ -55,7 +52,7 @@ Namespace NnsTextBox
         Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
             If NnsMode <> USE_MODE.Num OrElse Char.IsControl(e.KeyChar) Then Return
-            '数字OLY: NnsOnlyChar（空なら数字）にない文字と、NnsMaxValue を超える値になる文字は入力させません
+            'Num: NnsOnlyChar（空なら数字）にない文字と、NnsMaxValue を超える値になる文字は入力させません
             '（画面のＦキーはフォーカスを移さず OnValidating を通らないため、打った時点で止めます）
             Dim strText As String = Me.Text.Remove(Me.SelectionStart, Me.SelectionLength).Insert(Me.SelectionStart, e.KeyChar)
             If Not If(NnsOnlyChar = "", "0123456789", NnsOnlyChar).Contains(e.KeyChar) OrElse Val(strText) > NnsMaxValue Then e.Handled = True
